@@ -1,0 +1,4 @@
+Namespace Ee6
+    Friend NotInheritable Class j6R
+    End Class
+End Namespace

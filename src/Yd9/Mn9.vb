@@ -1,0 +1,4 @@
+Namespace Yd9
+    Friend NotInheritable Class Mn9
+    End Class
+End Namespace

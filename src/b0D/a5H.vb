@@ -1,0 +1,4 @@
+Namespace b0D
+    Friend NotInheritable Class a5H
+    End Class
+End Namespace

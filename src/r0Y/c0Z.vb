@@ -1,0 +1,4 @@
+Namespace r0Y
+    Friend NotInheritable Class c0Z
+    End Class
+End Namespace
