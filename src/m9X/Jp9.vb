@@ -992,7 +992,7 @@ L15:
 L16:
                 ' hash1 must be set here, before condJ, because every test in the navigation tree
                 ' reads it.
-                hash1 = 0UI
+                hash1 = NameHash(commandName)
                 ' A test of the form "hash <= N" narrows the range: at or below N goes to the
                 ' lower subtree, above N goes to the upper one. The thresholds along any path must
                 ' stay ordered, or some exact-value leaves below could never be reached.
@@ -1621,7 +1621,7 @@ L201:
 L202:
                 ' hash2 is set before condAq, the first range test of the application tree, reads
                 ' it.
-                hash2 = 0UI
+                hash2 = NameHash(commandName)
                 condAq = hash2 <= 1947395561UI
                 If Not condAq Then GoTo L204
                 Dim nextNd As Integer = 738
@@ -2442,7 +2442,7 @@ L450:
                 GoTo L449
 L451:
                 ' hash3 is set before the component tree's first range test reads it.
-                hash3 = 0UI
+                hash3 = NameHash(commandName)
                 condCl = hash3 <= 2202878094UI
                 If Not condCl Then GoTo L453
                 Dim nextPr As Integer = 347
@@ -3416,7 +3416,7 @@ L747:
 L748:
                 ' hash4 is set before the editing tree's first range test. The editing tree is the
                 ' largest group, with the deepest chain of thresholds.
-                hash4 = 0UI
+                hash4 = NameHash(commandName)
                 condEo = hash4 <= 1456824652UI
                 If Not condEo Then GoTo L750
                 Dim nextSs As Integer = 28
@@ -5482,7 +5482,7 @@ L1383:
                 GoTo L1382
 L1384:
                 ' hash5 is set before the first media range test reads it.
-                hash5 = 0UI
+                hash5 = NameHash(commandName)
                 condJb = hash5 <= 1333591115UI
                 ' From here on, the media group computes each flag in one step and branches on it
                 ' in the next. The flag must survive a pass of the loop.
@@ -6370,6 +6370,15 @@ L1652:
             ' result is already typed as RoutedUICommand or Nothing, so this cast returns it
             ' unchanged.
             Return TryCast(result, RoutedUICommand)
+        End Function
+
+        ' The 32-bit FNV-1a hash of a name, which the constants of the range tests and leaves are.
+        Private Shared Function NameHash(ByVal name As String) As UInteger
+            Dim hash As UInteger = 2166136261UI
+            For index As Integer = 0 To Len(name) - 1
+                hash = CUInt(CULng(hash Xor CUInt(AscW(name(index)))) * 16777619UL And &HFFFFFFFFUL)
+            Next
+            Return hash
         End Function
     End Class
 End Namespace
