@@ -9,6 +9,8 @@ Public Class Aj1Tests
         Assert.Equal(47, table.Length)
         Assert.Equal(New Byte() {0, 40, 80, 120, 160, 200, 240, 255}, table.Take(8).ToArray())
         Assert.All(table.Skip(7), Sub(entry) Assert.Equal(CByte(255), entry))
+        ' A factor whose multiples pass Integer's range is capped like any other.
+        Assert.Equal(CByte(255), Qa6.Aj1.Qn0(50000)(50006))
     End Sub
 
     <Fact>

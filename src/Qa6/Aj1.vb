@@ -22,7 +22,7 @@ Public Class Aj1
         Else
             values = New Integer(upperBound) {}
             For index As Integer = 0 To upperBound
-                Dim value As Integer = factor * index
+                Dim value As Long = CLng(factor) * index
                 m8CD.Di5x.q(353) = CByte((m8CD.Di5x.q(353) - factor) And 41)
                 ' The cap keeps every entry within Byte range, so CByte in f3W cannot overflow.
                 If value > 255 Then value = 255
