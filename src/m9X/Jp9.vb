@@ -3545,7 +3545,7 @@ L785:
                 nextTc = 8
                 GoTo L784
 L786:
-                command = z1Y.a6D.Lx4("́"c, 962)
+                command = z1Y.a6D.Lx4(ChrW(&H341), 962)
                 state = 8
                 Continue Do
 L787:
