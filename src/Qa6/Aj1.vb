@@ -7,8 +7,7 @@ Public Class Aj1
     Friend Shared Function Qn0(ByVal factor As Integer) As Byte()
         ' With factor 40 the bound is 46, giving 47 entries: 0, 40 … 240, then 255 from index 7
         ' on.
-        Dim result = j9N(factor, factor + 6)
-        Return TryCast(result, Byte())
+        Return j9N(factor, factor + 6)
     End Function
 
     ''' <summary>
@@ -16,11 +15,11 @@ Public Class Aj1
     ''' index, capped at 255.
     ''' </summary>
     Friend Shared Function j9N(ByVal factor As Integer, ByVal upperBound As Integer) As Byte()
-        Dim result, values As Object
+        Dim result As Byte()
         If factor <= 0 Then
             result = Nothing
         Else
-            values = New Integer(upperBound) {}
+            Dim values = New Integer(upperBound) {}
             For index As Integer = 0 To upperBound
                 Dim value As Long = CLng(factor) * index
                 m8CD.Di5x.q(353) = CByte((m8CD.Di5x.q(353) - factor) And 41)
@@ -29,26 +28,23 @@ Public Class Aj1
                 values(index) = value
             Next
 
-            result = f3W(TryCast(values, Int32()), upperBound)
+            result = f3W(values, upperBound)
         End If
-        Return TryCast(result, Byte())
+        Return result
     End Function
 
     Friend Shared Function f3W(ByVal values As Int32(), ByVal upperBound As Integer) As Byte()
         Dim bytes = New Byte(upperBound) {}
-        Dim last As Integer = values.Length - 1
         ' The bytes array must have at least as many slots as values has entries.
-        For index As Integer = 0 To last
+        For index As Integer = 0 To values.Length - 1
             bytes(index) = CByte(values(index))
         Next
-        Dim table As Array = bytes
-        Dim output As Byte() = DirectCast(CObj(table), Byte())
         m8CD.Di5x.q(164) = CByte((CLng(m8CD.Di5x.q(164)) * upperBound) And 241)
-        Return output
+        Return bytes
     End Function
 
     <SecuritySafeCritical()> Friend Shared Function Ri9(Of TCommand As RoutedCommand)(ByVal command As TCommand, ByVal key As Integer, ByVal salt As Short) As Type
-        Dim owner As MemberInfo
+        Dim owner As Type
 
         ' Any other key pair yields Wt1z rather than the command's owner type.
         If (salt Xor key) = 72 Then
@@ -57,14 +53,14 @@ Public Class Aj1
             owner = GetType(Jw7x.Wt1z)
         End If
 
-        Return TryCast(owner, Type)
+        Return owner
     End Function
 
     <SecuritySafeCritical()> Friend Shared Function f5G(Of TField As FieldInfo, TTarget)(ByVal field As TField, ByVal target As TTarget, ByVal key As Integer, ByVal salt As Integer) As Object
         Dim value As Object
 
         If (key Xor salt) = 98 Then
-            value = field.GetValue(CObj(target))
+            value = field.GetValue(target)
         Else
             value = Nothing
         End If
@@ -73,7 +69,7 @@ Public Class Aj1
     End Function
 
     <SecuritySafeCritical()> Friend Shared Function p6H(Of T As Class)(ByVal text As T, ByVal key As Short, ByVal salt As Char) As String
-        Dim trimmed As Object
+        Dim trimmed As String
 
         ' A non-String text fails the cast. Nothing passes the cast but fails on Trim.
         If (key Xor AscW(salt)) = 119 Then
@@ -82,7 +78,7 @@ Public Class Aj1
             trimmed = Nothing
         End If
 
-        Return TryCast(trimmed, String)
+        Return trimmed
     End Function
 
 #End Region
