@@ -34,8 +34,6 @@ Namespace m9X
             Dim condEv, condEw, condFa, condFd, condFi, condFj, condFn, condFq, condFw, condFx, condGb, condGe, condGj, condGm, condGq, condGt, condHa, condHb, condHf, condHi, condHn, condHo, condHs, condHv, condIb, condIc, condIg, condIj, condIo, condIr, condIv, condIy As Boolean
             Dim hash5 As UInteger
             Dim condJb, condJc, condJd, condJe, condJf, condJh, condJi, condJj, condJk, condJm, condJn, condJo, condJp, condJq, condJs, condJt, condJu, condJv, condJx, condJy, condJz, condKa, condKb, condKc, condKe, condKf, condKg, condKh, condKj, condKk, condKl, condKm, condKn, condKp, condKq, condKr, condKs, condKu, condKv As Boolean
-            ' Only used for the final cast after the loop.
-            Dim result As RoutedCommand
             Dim condG, condH, condJ, condK, condL, condM, condN, condP, condQ, condS, condT, condU, condW, condX, condZ, condAa, condAb, condAc, condAe, condAf, condAh, condAi, condAj, condAl, condAm, condAo, condAq, condAr, condAs, condAt, condAu, condAw, condAx, condAy, condBb, condBc, condBd, condBe, condBh, condBi, condBj, condBm, condBn, condBo, condBp, condBq, condBt, condBu, condBv, condBy, condBz, condCa, condCb, condCe, condCf, condCg, condCj, condCl, condCm, condCn, condCo, condCp, condCq, condCt, condCu, condCv, condCy, condCz, condDa, condDb, condDe, condDf, condDg, condDi, condDj, condDl, condDm, condDn, condDo, condDp, condDs, condDt, condDu, condDw, condDx, condDz, condEa, condEb, condEc, condEf, condEg, condEh, condEj, condEk, condEm, condEo, condEp, condEq, condEr, condEs, condEt, condEu, condEx, condEy, condEz, condFb, condFc, condFe, condFf, condFg, condFh, condFk, condFl, condFm, condFo, condFp, condFr, condFs, condFt, condFu, condFv, condFy, condFz, condGa, condGc, condGd, condGf, condGg, condGh, condGi, condGk, condGl, condGn, condGo, condGp, condGr, condGs, condGu, condGv, condGw, condGx, condGy, condGz, condHc, condHd, condHe, condHg, condHh, condHj, condHk, condHl, condHm, condHp, condHq, condHr, condHt, condHu, condHw, condHx, condHy, condHz, condIa, condId, condIe, condIf, condIh, condIi, condIk, condIl, condIm, condIn, condIp, condIq, condIs, condIt, condIu, condIw, condIx, condIz, condJg, condJl, condJr, condJw, condKd, condKi, condKo, condKt As Boolean
             ' The current step. Every value assigned to it must be one of the Case numbers 0 to
             ' 849. Any other value drops out of the Select into the setup code below, which clears
@@ -6366,10 +6364,7 @@ L1651:
 L1652:
             ' TryCast yields Nothing when command is Nothing or is not a RoutedUICommand, so an
             ' unknown name gives Nothing instead of an exception.
-            result = TryCast(command, RoutedUICommand)
-            ' result is already typed as RoutedUICommand or Nothing, so this cast returns it
-            ' unchanged.
-            Return TryCast(result, RoutedUICommand)
+            Return TryCast(command, RoutedUICommand)
         End Function
 
         ' The 32-bit FNV-1a hash of a name, which the constants of the range tests and leaves are.
