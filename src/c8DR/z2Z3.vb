@@ -4,7 +4,7 @@ Namespace c8DR
         ''' Compares left and right as Visual Basic compares text (textCompare True ignores case):
         ''' 0 when they are equal. A key pair other than AscW(salt) Xor key = 28 never matches.
         ''' </summary>
-        Friend Shared Function b1M3(Of T1, T2)(ByVal left As T1, ByVal right As T2, ByVal textCompare As Boolean, ByVal salt As Char, ByVal key As Integer) As Integer
+        Friend Shared Function CompareText(Of T1, T2)(ByVal left As T1, ByVal right As T2, ByVal textCompare As Boolean, ByVal salt As Char, ByVal key As Integer) As Integer
             Dim order As Integer
 
             If (AscW(salt) Xor key) = 28 Then

@@ -1049,9 +1049,9 @@ L30:
                 nextLi = 435
                 GoTo L29
 L31:
-                ' A name comparison counts as a match only when b1M3 returns 0. The comparison
-                ' rule (case, culture) is decided inside b1M3; this line only checks for zero.
-                Dim matchLj As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677480, GetType(Mq9c.w9MF), 1), False, "¼"c, 160) = 0
+                ' A name comparison counts as a match only when CompareText returns 0. The comparison
+                ' rule (case, culture) is decided inside CompareText; this line only checks for zero.
+                Dim matchLj As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677480, GetType(Mq9c.w9MF), 1), False, "¼"c, 160) = 0
                 GoTo L33
 L32:
                 matchLj = False
@@ -1080,7 +1080,7 @@ L37:
 L38:
                 ' The comparison result is stored in condO and tested in the next step (196, L39).
                 ' This is why condO is declared at method level.
-                condO = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677501, ownerType, 7), False, "ˑ"c, 717) = 0
+                condO = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677501, ownerType, 7), False, "ˑ"c, 717) = 0
                 state = 196
                 Continue Do
 L39:
@@ -1119,7 +1119,7 @@ L49:
                 nextLn = 251
                 GoTo L48
 L50:
-                Dim matchLo As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677489, ownerType, 1), False, "Ϩ"c, 1012) = 0
+                Dim matchLo As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677489, ownerType, 1), False, "Ϩ"c, 1012) = 0
                 GoTo L52
 L51:
                 matchLo = False
@@ -1141,7 +1141,7 @@ L56:
                 state = 260
                 Continue Do
 L57:
-                condR = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677899, ownerType, 8), False, "̤"c, 824) = 0
+                condR = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677899, ownerType, 8), False, "̤"c, 824) = 0
                 state = 469
                 Continue Do
 L58:
@@ -1190,7 +1190,7 @@ L71:
                 nextLt = 137
                 GoTo L70
 L72:
-                Dim matchLu As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677911, ownerType, 6), False, "ŏ"c, 339) = 0
+                Dim matchLu As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677911, ownerType, 6), False, "ŏ"c, 339) = 0
                 GoTo L74
 L73:
                 matchLu = False
@@ -1212,7 +1212,7 @@ L78:
                 state = 120
                 Continue Do
 L79:
-                condV = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677924, ownerType, 0), False, "ä"c, 248) = 0
+                condV = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677924, ownerType, 0), False, "ä"c, 248) = 0
                 state = 768
                 Continue Do
 L80:
@@ -1251,7 +1251,7 @@ L90:
                 nextLy = 372
                 GoTo L89
 L91:
-                Dim matchLz As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677942, ownerType, 2), False, "Ī"c, 310) = 0
+                Dim matchLz As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677942, ownerType, 2), False, "Ī"c, 310) = 0
                 GoTo L93
 L92:
                 matchLz = False
@@ -1273,7 +1273,7 @@ L97:
                 state = 365
                 Continue Do
 L98:
-                condY = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677827, GetType(Ee6.j6R), 6), False, "̎"c, 786) = 0
+                condY = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677827, GetType(Ee6.j6R), 6), False, "̎"c, 786) = 0
                 state = 140
                 Continue Do
 L99:
@@ -1332,7 +1332,7 @@ L115:
                 nextMf = 742
                 GoTo L114
 L116:
-                Dim matchMg As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677849, GetType(Jp9), 7), False, "Ȃ"c, 542) = 0
+                Dim matchMg As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677849, GetType(Jp9), 7), False, "Ȃ"c, 542) = 0
                 GoTo L118
 L117:
                 matchMg = False
@@ -1354,7 +1354,7 @@ L122:
                 state = 234
                 Continue Do
 L123:
-                condAd = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677843, ownerType, 0), False, "Ť"c, 376) = 0
+                condAd = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677843, ownerType, 0), False, "Ť"c, 376) = 0
                 state = 388
                 Continue Do
 L124:
@@ -1393,7 +1393,7 @@ L134:
                 nextMk = 748
                 GoTo L133
 L135:
-                Dim matchMl As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677863, GetType(Bm82.Yb1w.Es7c(Of )), 0), False, "ɵ"c, 617) = 0
+                Dim matchMl As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677863, GetType(Bm82.Yb1w.Es7c(Of )), 0), False, "ɵ"c, 617) = 0
                 GoTo L137
 L136:
                 matchMl = False
@@ -1417,7 +1417,7 @@ L141:
                 state = 587
                 Continue Do
 L142:
-                condAg = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677884, GetType(Jw7x.Wt1z), 0), False, "Ľ"c, 289) = 0
+                condAg = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677884, GetType(Jw7x.Wt1z), 0), False, "Ľ"c, 289) = 0
                 state = 132
                 Continue Do
 L143:
@@ -1468,7 +1468,7 @@ L156:
                 nextMq = 117
                 GoTo L155
 L157:
-                Dim matchMr As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677771, GetType(Tm9c.Xt2i), 6), False, "ń"c, 344) = 0
+                Dim matchMr As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677771, GetType(Tm9c.Xt2i), 6), False, "ń"c, 344) = 0
                 GoTo L159
 L158:
                 matchMr = False
@@ -1490,7 +1490,7 @@ L163:
                 state = 73
                 Continue Do
 L164:
-                condAk = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677766, GetType(z1Y.a6D), 6), False, "Ξ"c, 898) = 0
+                condAk = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677766, GetType(z1Y.a6D), 6), False, "Ξ"c, 898) = 0
                 state = 623
                 Continue Do
 L165:
@@ -1529,7 +1529,7 @@ L175:
                 nextMv = 468
                 GoTo L174
 L176:
-                Dim matchMw As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677778, GetType(Za2.Sq4), 5), False, "ǳ"c, 495) = 0
+                Dim matchMw As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677778, GetType(Za2.Sq4), 5), False, "ǳ"c, 495) = 0
                 GoTo L178
 L177:
                 matchMw = False
@@ -1551,7 +1551,7 @@ L182:
                 state = 295
                 Continue Do
 L183:
-                condAn = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677807, GetType(c8DR.z2Z3), 3), False, "ǰ"c, 492) = 0
+                condAn = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677807, GetType(c8DR.z2Z3), 3), False, "ǰ"c, 492) = 0
                 state = 428
                 Continue Do
 L184:
@@ -1671,7 +1671,7 @@ L216:
                 nextNh = 360
                 GoTo L215
 L217:
-                Dim matchNi As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677799, GetType(z1Y.a6D.q6Q), 7), False, "m"c, 113) = 0
+                Dim matchNi As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677799, GetType(z1Y.a6D.q6Q), 7), False, "m"c, 113) = 0
                 GoTo L219
 L218:
                 matchNi = False
@@ -1693,7 +1693,7 @@ L223:
                 state = 7
                 Continue Do
 L224:
-                condAv = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677812, GetType(b0D.a5H), 6), False, "̇"c, 795) = 0
+                condAv = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677812, GetType(b0D.a5H), 6), False, "̇"c, 795) = 0
                 state = 493
                 Continue Do
 L225:
@@ -1742,7 +1742,7 @@ L238:
                 nextNn = 314
                 GoTo L237
 L239:
-                Dim matchNo As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677702, ownerType, 2), False, "Œ"c, 334) = 0
+                Dim matchNo As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677702, ownerType, 2), False, "Œ"c, 334) = 0
                 GoTo L241
 L240:
                 matchNo = False
@@ -1764,7 +1764,7 @@ L245:
                 state = 457
                 Continue Do
 L246:
-                condAz = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677727, GetType(c8DR.z2Z3), 2), False, "ˍ"c, 721) = 0
+                condAz = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677727, GetType(c8DR.z2Z3), 2), False, "ˍ"c, 721) = 0
                 state = 670
                 Continue Do
 L247:
@@ -1784,7 +1784,7 @@ L251:
                 state = 47
                 Continue Do
 L252:
-                condBa = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677719, GetType(Qa6.Aj1), 1), False, "¸"c, 164) = 0
+                condBa = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677719, GetType(Qa6.Aj1), 1), False, "¸"c, 164) = 0
                 state = 596
                 Continue Do
 L253:
@@ -1843,7 +1843,7 @@ L269:
                 nextNv = 845
                 GoTo L268
 L270:
-                Dim matchNw As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677742, ownerType, 1), False, "Ú"c, 198) = 0
+                Dim matchNw As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677742, ownerType, 1), False, "Ú"c, 198) = 0
                 GoTo L272
 L271:
                 matchNw = False
@@ -1865,7 +1865,7 @@ L276:
                 state = 40
                 Continue Do
 L277:
-                condBf = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677736, ownerType, 1), False, "Ǌ"c, 470) = 0
+                condBf = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677736, ownerType, 1), False, "Ǌ"c, 470) = 0
                 state = 571
                 Continue Do
 L278:
@@ -1885,7 +1885,7 @@ L282:
                 state = 273
                 Continue Do
 L283:
-                condBg = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677728, ownerType, 0), False, "͇"c, 859) = 0
+                condBg = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677728, ownerType, 0), False, "͇"c, 859) = 0
                 state = 614
                 Continue Do
 L284:
@@ -1935,7 +1935,7 @@ L297:
                 nextOc = 3
                 GoTo L296
 L298:
-                Dim matchOd As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677759, GetType(m8CD.Di5x), 6), False, "Ù"c, 197) = 0
+                Dim matchOd As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677759, GetType(m8CD.Di5x), 6), False, "Ù"c, 197) = 0
                 GoTo L300
 L299:
                 matchOd = False
@@ -1957,7 +1957,7 @@ L304:
                 state = 0
                 Continue Do
 L305:
-                condBk = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677747, GetType(Mq9c.w9MF.Qe18), 1), False, "ϐ"c, 972) = 0
+                condBk = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677747, GetType(Mq9c.w9MF.Qe18), 1), False, "ϐ"c, 972) = 0
                 state = 750
                 Continue Do
 L306:
@@ -1977,7 +1977,7 @@ L310:
                 state = 520
                 Continue Do
 L311:
-                condBl = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677135, GetType(r0Y.c0Z), 4), False, "Ŗ"c, 330) = 0
+                condBl = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677135, GetType(r0Y.c0Z), 4), False, "Ŗ"c, 330) = 0
                 state = 48
                 Continue Do
 L312:
@@ -2046,7 +2046,7 @@ L331:
                 nextOl = 446
                 GoTo L330
 L332:
-                Dim matchOm As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677123, GetType(Tm9c.Xt2i), 7), False, ChrW(&H87), 155) = 0
+                Dim matchOm As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677123, GetType(Tm9c.Xt2i), 7), False, ChrW(&H87), 155) = 0
                 GoTo L334
 L333:
                 matchOm = False
@@ -2068,7 +2068,7 @@ L338:
                 state = 765
                 Continue Do
 L339:
-                condBr = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677139, GetType(b0D.a5H), 8), False, "ʲ"c, 686) = 0
+                condBr = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677139, GetType(b0D.a5H), 8), False, "ʲ"c, 686) = 0
                 state = 798
                 Continue Do
 L340:
@@ -2088,7 +2088,7 @@ L344:
                 state = 825
                 Continue Do
 L345:
-                condBs = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677167, GetType(Mq9c.w9MF.Qe18), 0), False, "¡"c, 189) = 0
+                condBs = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677167, GetType(Mq9c.w9MF.Qe18), 0), False, "¡"c, 189) = 0
                 state = 761
                 Continue Do
 L346:
@@ -2139,7 +2139,7 @@ L359:
                 nextOt = 509
                 GoTo L358
 L360:
-                Dim matchOu As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677157, ownerType, 7), False, "͇"c, 859) = 0
+                Dim matchOu As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677157, ownerType, 7), False, "͇"c, 859) = 0
                 GoTo L362
 L361:
                 matchOu = False
@@ -2161,7 +2161,7 @@ L366:
                 state = 474
                 Continue Do
 L367:
-                condBw = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677180, ownerType, 7), False, "ő"c, 333) = 0
+                condBw = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677180, ownerType, 7), False, "ő"c, 333) = 0
                 state = 591
                 Continue Do
 L368:
@@ -2181,7 +2181,7 @@ L372:
                 state = 426
                 Continue Do
 L373:
-                condBx = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677171, ownerType, 0), False, "Ͳ"c, 878) = 0
+                condBx = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677171, ownerType, 0), False, "Ͳ"c, 878) = 0
                 state = 631
                 Continue Do
 L374:
@@ -2240,7 +2240,7 @@ L390:
                 nextPb = 357
                 GoTo L389
 L391:
-                Dim matchPc As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677071, ownerType, 2), False, ChrW(&H96), 138) = 0
+                Dim matchPc As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677071, ownerType, 2), False, ChrW(&H96), 138) = 0
                 GoTo L393
 L392:
                 matchPc = False
@@ -2264,7 +2264,7 @@ L397:
                 state = stateTableB(24) + 414
                 Continue Do
 L398:
-                condCc = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677080, GetType(Tm9c.Xt2i), 7), False, "Ø"c, 196) = 0
+                condCc = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677080, GetType(Tm9c.Xt2i), 7), False, "Ø"c, 196) = 0
                 state = 699
                 Continue Do
 L399:
@@ -2284,7 +2284,7 @@ L403:
                 state = 625
                 Continue Do
 L404:
-                condCd = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677072, GetType(m8CD.Di5x), 0), False, "˽"c, 737) = 0
+                condCd = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677072, GetType(m8CD.Di5x), 0), False, "˽"c, 737) = 0
                 state = 285
                 Continue Do
 L405:
@@ -2333,7 +2333,7 @@ L418:
                 nextPi = 307
                 GoTo L417
 L419:
-                Dim matchPj As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677098, GetType(z1Y.a6D.q6Q), 2), False, "ƙ"c, 389) = 0
+                Dim matchPj As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677098, GetType(z1Y.a6D.q6Q), 2), False, "ƙ"c, 389) = 0
                 GoTo L421
 L420:
                 matchPj = False
@@ -2355,7 +2355,7 @@ L425:
                 state = 526
                 Continue Do
 L426:
-                condCh = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677109, GetType(Jw7x.Wt1z), 2), False, "ˤ"c, 760) = 0
+                condCh = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677109, GetType(Jw7x.Wt1z), 2), False, "ˤ"c, 760) = 0
                 state = 802
                 Continue Do
 L427:
@@ -2375,7 +2375,7 @@ L431:
                 state = 203
                 Continue Do
 L432:
-                condCi = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677007, ownerType, 0), False, "ģ"c, 319) = 0
+                condCi = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677007, ownerType, 0), False, "ģ"c, 319) = 0
                 state = 633
                 Continue Do
 L433:
@@ -2502,7 +2502,7 @@ L468:
                 nextPw = 692
                 GoTo L467
 L469:
-                Dim matchPx As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676993, GetType(Yd9.Mn9), 4), False, "E"c, 89) = 0
+                Dim matchPx As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676993, GetType(Yd9.Mn9), 4), False, "E"c, 89) = 0
                 GoTo L471
 L470:
                 matchPx = False
@@ -2524,7 +2524,7 @@ L475:
                 state = 797
                 Continue Do
 L476:
-                condCr = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677015, GetType(b0D.a5H), 4), False, "ʹ"c, 677) = 0
+                condCr = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677015, GetType(b0D.a5H), 4), False, "ʹ"c, 677) = 0
                 state = 652
                 Continue Do
 L477:
@@ -2544,7 +2544,7 @@ L481:
                 state = 375
                 Continue Do
 L482:
-                condCs = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677030, ownerType, 2), False, "ņ"c, 346) = 0
+                condCs = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677030, ownerType, 2), False, "ņ"c, 346) = 0
                 state = 21
                 Continue Do
 L483:
@@ -2593,7 +2593,7 @@ L496:
                 nextQd = 515
                 GoTo L495
 L497:
-                Dim matchQe As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677052, ownerType, 7), False, "͑"c, 845) = 0
+                Dim matchQe As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677052, ownerType, 7), False, "͑"c, 845) = 0
                 GoTo L499
 L498:
                 matchQe = False
@@ -2615,7 +2615,7 @@ L503:
                 state = 139
                 Continue Do
 L504:
-                condCw = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676941, GetType(Jw7x.Wt1z), 5), False, "γ"c, 943) = 0
+                condCw = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676941, GetType(Jw7x.Wt1z), 5), False, "γ"c, 943) = 0
                 state = 5
                 Continue Do
 L505:
@@ -2635,7 +2635,7 @@ L509:
                 state = 34
                 Continue Do
 L510:
-                condCx = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676949, ownerType, 8), False, "ɓ"c, 591) = 0
+                condCx = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676949, ownerType, 8), False, "ɓ"c, 591) = 0
                 state = 274
                 Continue Do
 L511:
@@ -2694,7 +2694,7 @@ L527:
                 nextQl = 565
                 GoTo L526
 L528:
-                Dim matchQm As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676963, GetType(c8DR.z2Z3), 5), False, "ů"c, 371) = 0
+                Dim matchQm As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676963, GetType(c8DR.z2Z3), 5), False, "ů"c, 371) = 0
                 GoTo L530
 L529:
                 matchQm = False
@@ -2716,7 +2716,7 @@ L534:
                 state = 151
                 Continue Do
 L535:
-                condDc = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676984, GetType(Jw7x.Wt1z), 8), False, "Z"c, 70) = 0
+                condDc = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676984, GetType(Jw7x.Wt1z), 8), False, "Z"c, 70) = 0
                 state = 352
                 Continue Do
 L536:
@@ -2736,7 +2736,7 @@ L540:
                 state = 171
                 Continue Do
 L541:
-                condDd = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677383, ownerType, 7), False, "Ō"c, 336) = 0
+                condDd = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677383, ownerType, 7), False, "Ō"c, 336) = 0
                 state = 632
                 Continue Do
 L542:
@@ -2785,7 +2785,7 @@ L555:
                 nextQs = 248
                 GoTo L554
 L556:
-                Dim matchQt As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677418, ownerType, 7), False, "ř"c, 325) = 0
+                Dim matchQt As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677418, ownerType, 7), False, "ř"c, 325) = 0
                 GoTo L558
 L557:
                 matchQt = False
@@ -2807,7 +2807,7 @@ L562:
                 state = 300
                 Continue Do
 L563:
-                condDh = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677437, ownerType, 3), False, "˼"c, 736) = 0
+                condDh = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677437, ownerType, 3), False, "˼"c, 736) = 0
                 state = 56
                 Continue Do
 L564:
@@ -2846,7 +2846,7 @@ L574:
                 nextQx = 14
                 GoTo L573
 L575:
-                Dim matchQy As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677325, ownerType, 0), False, "ʆ"c, 666) = 0
+                Dim matchQy As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677325, ownerType, 0), False, "ʆ"c, 666) = 0
                 GoTo L577
 L576:
                 matchQy = False
@@ -2868,7 +2868,7 @@ L581:
                 state = 318
                 Continue Do
 L582:
-                condDk = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677338, GetType(z1Y.a6D.q6Q), 6), False, "͇"c, 859) = 0
+                condDk = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677338, GetType(z1Y.a6D.q6Q), 6), False, "͇"c, 859) = 0
                 state = 30
                 Continue Do
 L583:
@@ -2937,7 +2937,7 @@ L602:
                 nextRf = 809
                 GoTo L601
 L603:
-                Dim matchRg As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677353, ownerType, 1), False, "Ȍ"c, 528) = 0
+                Dim matchRg As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677353, ownerType, 1), False, "Ȍ"c, 528) = 0
                 GoTo L605
 L604:
                 matchRg = False
@@ -2959,7 +2959,7 @@ L609:
                 state = 824
                 Continue Do
 L610:
-                condDq = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677361, ownerType, 6), False, ChrW(&H93), 143) = 0
+                condDq = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677361, ownerType, 6), False, ChrW(&H93), 143) = 0
                 state = 715
                 Continue Do
 L611:
@@ -2979,7 +2979,7 @@ L615:
                 state = 683
                 Continue Do
 L616:
-                condDr = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677251, GetType(z1Y.a6D), 5), False, "ˉ"c, 725) = 0
+                condDr = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677251, GetType(z1Y.a6D), 5), False, "ˉ"c, 725) = 0
                 state = 597
                 Continue Do
 L617:
@@ -3030,7 +3030,7 @@ L630:
                 nextRm = stateTableA(367) + 248
                 GoTo L629
 L631:
-                Dim matchRn As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677269, GetType(Yd9.Mn9), 2), False, "ǹ"c, 485) = 0
+                Dim matchRn As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677269, GetType(Yd9.Mn9), 2), False, "ǹ"c, 485) = 0
                 GoTo L633
 L632:
                 matchRn = False
@@ -3052,7 +3052,7 @@ L637:
                 state = 624
                 Continue Do
 L638:
-                condDv = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677283, ownerType, 8), False, "Ï"c, 211) = 0
+                condDv = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677283, ownerType, 8), False, "Ï"c, 211) = 0
                 state = 588
                 Continue Do
 L639:
@@ -3091,7 +3091,7 @@ L649:
                 nextRr = 628
                 GoTo L648
 L650:
-                Dim matchRs As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677284, GetType(Bm82.Yb1w), 4), False, "ƽ"c, 417) = 0
+                Dim matchRs As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677284, GetType(Bm82.Yb1w), 4), False, "ƽ"c, 417) = 0
                 GoTo L652
 L651:
                 matchRs = False
@@ -3113,7 +3113,7 @@ L656:
                 state = 29
                 Continue Do
 L657:
-                condDy = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677298, GetType(b0D.a5H), 2), False, ChrW(0), 28) = 0
+                condDy = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677298, GetType(b0D.a5H), 2), False, ChrW(0), 28) = 0
                 state = 167
                 Continue Do
 L658:
@@ -3172,7 +3172,7 @@ L674:
                 nextRy = 246
                 GoTo L673
 L675:
-                Dim matchRz As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677212, ownerType, 6), False, "ƾ"c, 418) = 0
+                Dim matchRz As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677212, ownerType, 6), False, "ƾ"c, 418) = 0
                 GoTo L677
 L676:
                 matchRz = False
@@ -3194,7 +3194,7 @@ L681:
                 state = 356
                 Continue Do
 L682:
-                condEd = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677221, GetType(Bm82.Yb1w), 3), False, ")"c, 53) = 0
+                condEd = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677221, GetType(Bm82.Yb1w), 3), False, ")"c, 53) = 0
                 state = 20
                 Continue Do
 L683:
@@ -3214,7 +3214,7 @@ L687:
                 state = 402
                 Continue Do
 L688:
-                condEe = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677245, ownerType, 5), False, "ϱ"c, 1005) = 0
+                condEe = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677245, ownerType, 5), False, "ϱ"c, 1005) = 0
                 state = 194
                 Continue Do
 L689:
@@ -3263,7 +3263,7 @@ L702:
                 nextSf = 309
                 GoTo L701
 L703:
-                Dim matchSg As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676619, ownerType, 7), False, "Đ"c, 268) = 0
+                Dim matchSg As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676619, ownerType, 7), False, "Đ"c, 268) = 0
                 GoTo L705
 L704:
                 matchSg = False
@@ -3285,7 +3285,7 @@ L709:
                 state = 212
                 Continue Do
 L710:
-                condEi = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676632, GetType(Mq9c.w9MF.Qe18), 2), False, "ñ"c, 237) = 0
+                condEi = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676632, GetType(Mq9c.w9MF.Qe18), 2), False, "ñ"c, 237) = 0
                 state = 668
                 Continue Do
 L711:
@@ -3324,7 +3324,7 @@ L721:
                 nextSk = 707
                 GoTo L720
 L722:
-                Dim matchSl As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676650, ownerType, 1), False, "ʫ"c, 695) = 0
+                Dim matchSl As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676650, ownerType, 1), False, "ʫ"c, 695) = 0
                 GoTo L724
 L723:
                 matchSl = False
@@ -3346,7 +3346,7 @@ L728:
                 state = 669
                 Continue Do
 L729:
-                condEl = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676667, ownerType, 5), False, "ʚ"c, 646) = 0
+                condEl = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676667, ownerType, 5), False, "ʚ"c, 646) = 0
                 state = 429
                 Continue Do
 L730:
@@ -3488,7 +3488,7 @@ L768:
                 nextSy = 71
                 GoTo L767
 L769:
-                Dim matchSz As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676662, GetType(Mq9c.w9MF.Qe18), 6), False, "Ņ"c, 345) = 0
+                Dim matchSz As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676662, GetType(Mq9c.w9MF.Qe18), 6), False, "Ņ"c, 345) = 0
                 GoTo L771
 L770:
                 matchSz = False
@@ -3510,7 +3510,7 @@ L775:
                 state = 218
                 Continue Do
 L776:
-                condEv = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676570, ownerType, 0), False, "G"c, 91) = 0
+                condEv = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676570, ownerType, 0), False, "G"c, 91) = 0
                 state = 191
                 Continue Do
 L777:
@@ -3530,7 +3530,7 @@ L781:
                 state = 8
                 Continue Do
 L782:
-                condEw = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676590, GetType(Za2.Sq4), 8), False, "ȳ"c, 559) = 0
+                condEw = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676590, GetType(Za2.Sq4), 8), False, "ȳ"c, 559) = 0
                 state = 783
                 Continue Do
 L783:
@@ -3579,7 +3579,7 @@ L796:
                 nextTf = 803
                 GoTo L795
 L797:
-                Dim matchTg As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676597, GetType(r0Y.c0Z), 5), False, ChrW(&H7F), 99) = 0
+                Dim matchTg As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676597, GetType(r0Y.c0Z), 5), False, ChrW(&H7F), 99) = 0
                 GoTo L799
 L798:
                 matchTg = False
@@ -3601,7 +3601,7 @@ L803:
                 state = 18
                 Continue Do
 L804:
-                condFa = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676483, ownerType, 1), False, "Û"c, 199) = 0
+                condFa = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676483, ownerType, 1), False, "Û"c, 199) = 0
                 state = 829
                 Continue Do
 L805:
@@ -3640,7 +3640,7 @@ L815:
                 nextTk = 830
                 GoTo L814
 L816:
-                Dim matchTl As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676527, ownerType, 3), False, "Ƈ"c, 411) = 0
+                Dim matchTl As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676527, ownerType, 3), False, "Ƈ"c, 411) = 0
                 GoTo L818
 L817:
                 matchTl = False
@@ -3662,7 +3662,7 @@ L822:
                 state = stateTableA(352) + 141
                 Continue Do
 L823:
-                condFd = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676543, ownerType, 6), False, "͋"c, 855) = 0
+                condFd = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676543, ownerType, 6), False, "͋"c, 855) = 0
                 state = 94
                 Continue Do
 L824:
@@ -3721,7 +3721,7 @@ L840:
                 nextTr = 32
                 GoTo L839
 L841:
-                Dim matchTs As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676429, ownerType, 1), False, "ϲ"c, 1006) = 0
+                Dim matchTs As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676429, ownerType, 1), False, "ϲ"c, 1006) = 0
                 GoTo L843
 L842:
                 matchTs = False
@@ -3743,7 +3743,7 @@ L847:
                 state = stateTableA(402) + 377
                 Continue Do
 L848:
-                condFi = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676441, ownerType, 2), False, "Ǖ"c, 457) = 0
+                condFi = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676441, ownerType, 2), False, "Ǖ"c, 457) = 0
                 state = 258
                 Continue Do
 L849:
@@ -3763,7 +3763,7 @@ L853:
                 state = 38
                 Continue Do
 L854:
-                condFj = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676457, ownerType, 5), False, "e"c, 121) = 0
+                condFj = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676457, ownerType, 5), False, "e"c, 121) = 0
                 state = 606
                 Continue Do
 L855:
@@ -3812,7 +3812,7 @@ L868:
                 nextTy = 542
                 GoTo L867
 L869:
-                Dim matchTz As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676474, ownerType, 0), False, "ɨ"c, 628) = 0
+                Dim matchTz As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676474, ownerType, 0), False, "ɨ"c, 628) = 0
                 GoTo L871
 L870:
                 matchTz = False
@@ -3834,7 +3834,7 @@ L875:
                 state = 186
                 Continue Do
 L876:
-                condFn = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676878, ownerType, 7), False, "ý"c, 225) = 0
+                condFn = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676878, ownerType, 7), False, "ý"c, 225) = 0
                 state = 680
                 Continue Do
 L877:
@@ -3873,7 +3873,7 @@ L887:
                 nextUd = 195
                 GoTo L886
 L888:
-                Dim matchUe As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676884, ownerType, 2), False, "ϋ"c, 983) = 0
+                Dim matchUe As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676884, ownerType, 2), False, "ϋ"c, 983) = 0
                 GoTo L890
 L889:
                 matchUe = False
@@ -3895,7 +3895,7 @@ L894:
                 state = 16
                 Continue Do
 L895:
-                condFq = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676897, ownerType, 6), False, "ˠ"c, 764) = 0
+                condFq = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676897, ownerType, 6), False, "ˠ"c, 764) = 0
                 state = 711
                 Continue Do
 L896:
@@ -3964,7 +3964,7 @@ L915:
                 nextUl = 406
                 GoTo L914
 L916:
-                Dim matchUm As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676912, GetType(z1Y.a6D), 8), False, "ǰ"c, 492) = 0
+                Dim matchUm As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676912, GetType(z1Y.a6D), 8), False, "ǰ"c, 492) = 0
                 GoTo L918
 L917:
                 matchUm = False
@@ -3986,7 +3986,7 @@ L922:
                 state = 215
                 Continue Do
 L923:
-                condFw = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676801, ownerType, 0), False, "ɲ"c, 622) = 0
+                condFw = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676801, ownerType, 0), False, "ɲ"c, 622) = 0
                 state = 828
                 Continue Do
 L924:
@@ -4006,7 +4006,7 @@ L928:
                 state = 781
                 Continue Do
 L929:
-                condFx = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676847, GetType(b0D.a5H), 0), False, "w"c, 107) = 0
+                condFx = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676847, GetType(b0D.a5H), 0), False, "w"c, 107) = 0
                 state = 80
                 Continue Do
 L930:
@@ -4055,7 +4055,7 @@ L943:
                 nextUs = 17
                 GoTo L942
 L944:
-                Dim matchUt As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676862, ownerType, 7), False, "±"c, 173) = 0
+                Dim matchUt As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676862, ownerType, 7), False, "±"c, 173) = 0
                 GoTo L946
 L945:
                 matchUt = False
@@ -4077,7 +4077,7 @@ L950:
                 state = 235
                 Continue Do
 L951:
-                condGb = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676736, GetType(c8DR.z2Z3), 7), False, "k"c, 119) = 0
+                condGb = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676736, GetType(c8DR.z2Z3), 7), False, "k"c, 119) = 0
                 state = 486
                 Continue Do
 L952:
@@ -4116,7 +4116,7 @@ L962:
                 nextUx = 173
                 GoTo L961
 L963:
-                Dim matchUy As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676765, ownerType, 7), False, "ɍ"c, 593) = 0
+                Dim matchUy As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676765, ownerType, 7), False, "ɍ"c, 593) = 0
                 GoTo L965
 L964:
                 matchUy = False
@@ -4138,7 +4138,7 @@ L969:
                 state = 350
                 Continue Do
 L970:
-                condGe = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676774, GetType(r0Y.c0Z), 4), False, "'"c, 59) = 0
+                condGe = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676774, GetType(r0Y.c0Z), 4), False, "'"c, 59) = 0
                 state = 497
                 Continue Do
 L971:
@@ -4197,7 +4197,7 @@ L987:
                 nextVe = 581
                 GoTo L986
 L988:
-                Dim matchVf As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676786, GetType(d3T2.Km53), 1), False, "̜"c, 768) = 0
+                Dim matchVf As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676786, GetType(d3T2.Km53), 1), False, "̜"c, 768) = 0
                 GoTo L990
 L989:
                 matchVf = False
@@ -4219,7 +4219,7 @@ L994:
                 state = 579
                 Continue Do
 L995:
-                condGj = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676703, ownerType, 0), False, "ƅ"c, 409) = 0
+                condGj = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676703, ownerType, 0), False, "ƅ"c, 409) = 0
                 state = 521
                 Continue Do
 L996:
@@ -4258,7 +4258,7 @@ L1006:
                 nextVj = 577
                 GoTo L1005
 L1007:
-                Dim matchVk As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676699, ownerType, 8), False, "̘"c, 772) = 0
+                Dim matchVk As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676699, ownerType, 8), False, "̘"c, 772) = 0
                 GoTo L1009
 L1008:
                 matchVk = False
@@ -4280,7 +4280,7 @@ L1013:
                 state = 434
                 Continue Do
 L1014:
-                condGm = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676730, ownerType, 6), False, "İ"c, 300) = 0
+                condGm = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676730, ownerType, 6), False, "İ"c, 300) = 0
                 state = 698
                 Continue Do
 L1015:
@@ -4329,7 +4329,7 @@ L1028:
                 nextVp = 550
                 GoTo L1027
 L1029:
-                Dim matchVq As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676105, ownerType, 0), False, "S"c, 79) = 0
+                Dim matchVq As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676105, ownerType, 0), False, "S"c, 79) = 0
                 GoTo L1031
 L1030:
                 matchVq = False
@@ -4351,7 +4351,7 @@ L1035:
                 state = 552
                 Continue Do
 L1036:
-                condGq = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676112, GetType(Mq9c.w9MF.Qe18), 5), False, "ǀ"c, 476) = 0
+                condGq = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676112, GetType(Mq9c.w9MF.Qe18), 5), False, "ǀ"c, 476) = 0
                 ' Next step after this comparison is an array entry plus 344, so the matching
                 ' branch depends on table contents.
                 state = stateTableA(345) + 344
@@ -4392,7 +4392,7 @@ L1047:
                 nextVu = stateTableB(35) + 567
                 GoTo L1046
 L1048:
-                Dim matchVv As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676151, ownerType, 8), False, "Ľ"c, 289) = 0
+                Dim matchVv As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676151, ownerType, 8), False, "Ľ"c, 289) = 0
                 GoTo L1050
 L1049:
                 matchVv = False
@@ -4414,7 +4414,7 @@ L1054:
                 state = 217
                 Continue Do
 L1055:
-                condGt = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676038, ownerType, 8), False, "Ç"c, 219) = 0
+                condGt = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676038, ownerType, 8), False, "Ç"c, 219) = 0
                 state = 190
                 Continue Do
 L1056:
@@ -4493,7 +4493,7 @@ L1078:
                 nextWd = 536
                 GoTo L1077
 L1079:
-                Dim matchWe As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676049, ownerType, 7), False, "̿"c, 803) = 0
+                Dim matchWe As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676049, ownerType, 7), False, "̿"c, 803) = 0
                 GoTo L1081
 L1080:
                 matchWe = False
@@ -4515,7 +4515,7 @@ L1085:
                 state = 685
                 Continue Do
 L1086:
-                condHa = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676072, GetType(b0D.a5H), 2), False, "ȕ"c, 521) = 0
+                condHa = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676072, GetType(b0D.a5H), 2), False, "ȕ"c, 521) = 0
                 state = 578
                 Continue Do
 L1087:
@@ -4535,7 +4535,7 @@ L1091:
                 state = 604
                 Continue Do
 L1092:
-                condHb = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959677736, ownerType, 1), False, "ϗ"c, 971) = 0
+                condHb = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959677736, ownerType, 1), False, "ϗ"c, 971) = 0
                 state = 554
                 Continue Do
 L1093:
@@ -4584,7 +4584,7 @@ L1106:
                 nextWk = 63
                 GoTo L1105
 L1107:
-                Dim matchWl As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676083, ownerType, 7), False, "ʬ"c, 688) = 0
+                Dim matchWl As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676083, ownerType, 7), False, "ʬ"c, 688) = 0
                 GoTo L1109
 L1108:
                 matchWl = False
@@ -4606,7 +4606,7 @@ L1113:
                 state = 731
                 Continue Do
 L1114:
-                condHf = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675974, ownerType, 6), False, "ǣ"c, 511) = 0
+                condHf = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675974, ownerType, 6), False, "ǣ"c, 511) = 0
                 state = 51
                 Continue Do
 L1115:
@@ -4645,7 +4645,7 @@ L1125:
                 nextWp = 548
                 GoTo L1124
 L1126:
-                Dim matchWq As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675986, GetType(c8DR.z2Z3), 2), False, "̿"c, 803) = 0
+                Dim matchWq As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675986, GetType(c8DR.z2Z3), 2), False, "̿"c, 803) = 0
                 GoTo L1128
 L1127:
                 matchWq = False
@@ -4667,7 +4667,7 @@ L1132:
                 state = 283
                 Continue Do
 L1133:
-                condHi = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676028, ownerType, 3), False, "˕"c, 713) = 0
+                condHi = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676028, ownerType, 3), False, "˕"c, 713) = 0
                 state = 610
                 Continue Do
 L1134:
@@ -4726,7 +4726,7 @@ L1150:
                 nextWw = 178
                 GoTo L1149
 L1151:
-                Dim matchWx As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675919, GetType(Jw7x.Wt1z), 2), False, "ʑ"c, 653) = 0
+                Dim matchWx As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675919, GetType(Jw7x.Wt1z), 2), False, "ʑ"c, 653) = 0
                 GoTo L1153
 L1152:
                 matchWx = False
@@ -4748,7 +4748,7 @@ L1157:
                 state = 562
                 Continue Do
 L1158:
-                condHn = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675935, ownerType, 8), False, "ȝ"c, 513) = 0
+                condHn = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675935, ownerType, 8), False, "ȝ"c, 513) = 0
                 state = 472
                 Continue Do
 L1159:
@@ -4767,7 +4767,7 @@ L1163:
                 state = 563
                 Continue Do
 L1164:
-                condHo = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675938, GetType(m8CD.Di5x), 5), False, ChrW(&H8D), 145) = 0
+                condHo = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675938, GetType(m8CD.Di5x), 5), False, ChrW(&H8D), 145) = 0
                 state = 736
                 Continue Do
 L1165:
@@ -4816,7 +4816,7 @@ L1178:
                 nextXd = 818
                 GoTo L1177
 L1179:
-                Dim matchXe As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675963, ownerType, 8), False, "˩"c, 757) = 0
+                Dim matchXe As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675963, ownerType, 8), False, "˩"c, 757) = 0
                 GoTo L1181
 L1180:
                 matchXe = False
@@ -4837,7 +4837,7 @@ L1185:
                 state = 91
                 Continue Do
 L1186:
-                condHs = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676359, ownerType, 6), False, "Ǡ"c, 508) = 0
+                condHs = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676359, ownerType, 6), False, "Ǡ"c, 508) = 0
                 state = 584
                 Continue Do
 L1187:
@@ -4876,7 +4876,7 @@ L1197:
                 nextXi = 35
                 GoTo L1196
 L1198:
-                Dim matchXj As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676377, GetType(d3T2.Km53), 8), False, "^"c, 66) = 0
+                Dim matchXj As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676377, GetType(d3T2.Km53), 8), False, "^"c, 66) = 0
                 GoTo L1200
 L1199:
                 matchXj = False
@@ -4898,7 +4898,7 @@ L1204:
                 state = 772
                 Continue Do
 L1205:
-                condHv = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676395, GetType(Yd9.Mn9), 8), False, "͋"c, 855) = 0
+                condHv = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676395, GetType(Yd9.Mn9), 8), False, "͋"c, 855) = 0
                 state = 756
                 Continue Do
 L1206:
@@ -4967,7 +4967,7 @@ L1225:
                 nextXq = 339
                 GoTo L1224
 L1226:
-                Dim matchXr As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676296, ownerType, 5), False, ">"c, 34) = 0
+                Dim matchXr As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676296, ownerType, 5), False, ">"c, 34) = 0
                 GoTo L1228
 L1227:
                 matchXr = False
@@ -4989,7 +4989,7 @@ L1232:
                 state = 524
                 Continue Do
 L1233:
-                condIb = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676318, ownerType, 5), False, "Ʋ"c, 430) = 0
+                condIb = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676318, ownerType, 5), False, "Ʋ"c, 430) = 0
                 state = 759
                 Continue Do
 L1234:
@@ -5009,7 +5009,7 @@ L1238:
                 state = 647
                 Continue Do
 L1239:
-                condIc = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676330, GetType(Jp9), 6), False, "̮"c, 818) = 0
+                condIc = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676330, GetType(Jp9), 6), False, "̮"c, 818) = 0
                 state = 1
                 Continue Do
 L1240:
@@ -5058,7 +5058,7 @@ L1253:
                 nextXx = 153
                 GoTo L1252
 L1254:
-                Dim matchXy As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676351, GetType(Tm9c.Xt2i), 4), False, "ɵ"c, 617) = 0
+                Dim matchXy As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676351, GetType(Tm9c.Xt2i), 4), False, "ɵ"c, 617) = 0
                 GoTo L1256
 L1255:
                 matchXy = False
@@ -5080,7 +5080,7 @@ L1260:
                 state = 229
                 Continue Do
 L1261:
-                condIg = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676231, GetType(Bm82.Yb1w), 5), False, "ʎ"c, 658) = 0
+                condIg = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676231, GetType(Bm82.Yb1w), 5), False, "ʎ"c, 658) = 0
                 state = 498
                 Continue Do
 L1262:
@@ -5118,7 +5118,7 @@ L1272:
                 nextYc = 96
                 GoTo L1271
 L1273:
-                Dim matchYd As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676248, ownerType, 8), False, "ʄ"c, 664) = 0
+                Dim matchYd As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676248, ownerType, 8), False, "ʄ"c, 664) = 0
                 GoTo L1275
 L1274:
                 matchYd = False
@@ -5140,7 +5140,7 @@ L1279:
                 state = 595
                 Continue Do
 L1280:
-                condIj = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676282, GetType(b0D.a5H), 1), False, "̲"c, 814) = 0
+                condIj = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676282, GetType(b0D.a5H), 1), False, "̲"c, 814) = 0
                 state = 86
                 Continue Do
 L1281:
@@ -5199,7 +5199,7 @@ L1297:
                 nextYj = 776
                 GoTo L1296
 L1298:
-                Dim matchYk As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676162, ownerType, 8), False, "ϖ"c, 970) = 0
+                Dim matchYk As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676162, ownerType, 8), False, "ϖ"c, 970) = 0
                 GoTo L1300
 L1299:
                 matchYk = False
@@ -5221,7 +5221,7 @@ L1304:
                 state = 348
                 Continue Do
 L1305:
-                condIo = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676189, ownerType, 0), False, "ɟ"c, 579) = 0
+                condIo = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676189, ownerType, 0), False, "ɟ"c, 579) = 0
                 state = 533
                 Continue Do
 L1306:
@@ -5260,7 +5260,7 @@ L1316:
                 nextYo = 206
                 GoTo L1315
 L1317:
-                Dim matchYp As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959676193, GetType(Ee6.j6R), 4), False, "ȏ"c, 531) = 0
+                Dim matchYp As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959676193, GetType(Ee6.j6R), 4), False, "ȏ"c, 531) = 0
                 GoTo L1319
 L1318:
                 matchYp = False
@@ -5282,7 +5282,7 @@ L1323:
                 state = 126
                 Continue Do
 L1324:
-                condIr = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675595, ownerType, 4), False, "Ț"c, 518) = 0
+                condIr = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675595, ownerType, 4), False, "Ț"c, 518) = 0
                 state = 787
                 Continue Do
 L1325:
@@ -5330,7 +5330,7 @@ L1338:
                 nextYu = 36
                 GoTo L1337
 L1339:
-                Dim matchYv As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675605, GetType(Qa6.Aj1), 8), False, "Ș"c, 516) = 0
+                Dim matchYv As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675605, GetType(Qa6.Aj1), 8), False, "Ș"c, 516) = 0
                 GoTo L1341
 L1340:
                 matchYv = False
@@ -5352,7 +5352,7 @@ L1345:
                 state = stateTableB(343) + 362
                 Continue Do
 L1346:
-                condIv = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675628, ownerType, 6), False, "ʑ"c, 653) = 0
+                condIv = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675628, ownerType, 6), False, "ʑ"c, 653) = 0
                 state = 10
                 Continue Do
 L1347:
@@ -5391,7 +5391,7 @@ L1357:
                 nextYz = 268
                 GoTo L1356
 L1358:
-                Dim matchZa As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675636, ownerType, 3), False, "ν"c, 929) = 0
+                Dim matchZa As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675636, ownerType, 3), False, "ν"c, 929) = 0
                 GoTo L1360
 L1359:
                 matchZa = False
@@ -5413,7 +5413,7 @@ L1364:
                 state = 701
                 Continue Do
 L1365:
-                condIy = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675520, GetType(Qa6.Aj1), 6), False, "ŧ"c, 379) = 0
+                condIy = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675520, GetType(Qa6.Aj1), 6), False, "ŧ"c, 379) = 0
                 state = 122
                 Continue Do
 L1366:
@@ -5557,7 +5557,7 @@ L1406:
                 nextZm = 298
                 GoTo L1405
 L1407:
-                Dim matchZn As Boolean = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675539, ownerType, 7), False, ">"c, 34) = 0
+                Dim matchZn As Boolean = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675539, ownerType, 7), False, ">"c, 34) = 0
                 GoTo L1409
 L1408:
                 matchZn = False
@@ -5579,7 +5579,7 @@ L1413:
                 state = 462
                 Continue Do
 L1414:
-                condJh = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675567, ownerType, 4), False, "˶"c, 746) = 0
+                condJh = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675567, ownerType, 4), False, "˶"c, 746) = 0
                 state = 184
                 Continue Do
 L1415:
@@ -5599,7 +5599,7 @@ L1419:
                 state = 590
                 Continue Do
 L1420:
-                condJi = c8DR.z2Z3.b1M3(Of String, String)(commandName, z1Y.a6D.e9L(1959675576, ownerType, 7), False, "ņ"c, 346) = 0
+                condJi = c8DR.z2Z3.CompareText(Of String, String)(commandName, z1Y.a6D.e9L(1959675576, ownerType, 7), False, "ņ"c, 346) = 0
                 state = 675
                 Continue Do
 L1421:
@@ -5654,7 +5654,7 @@ L1436:
                 nextZt = 231
                 GoTo L1435
 L1437:
-                ' Media names are compared with Visual Basic's "=" operator, not b1M3. Its case
+                ' Media names are compared with Visual Basic's "=" operator, not CompareText. Its case
                 ' rule follows the file's Option Compare setting (Binary by default, which is
                 ' exact and case-sensitive), so the rule can differ from the other four groups.
                 Dim matchZu As Boolean = commandName = z1Y.a6D.e9L(1959675457, GetType(d3T2.Km53), 5)
